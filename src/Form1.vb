@@ -36,7 +36,7 @@ Public Class Form1
     End Sub
 
     Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
-        If first = 0 And ComboBox1.Text = "Custom..." Then Form2.ShowDialog()
+        If ComboBox1.Text = "Custom..." Then Form2.ShowDialog()
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
