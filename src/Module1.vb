@@ -35,9 +35,7 @@ Module Module1
     Sub myinitializeV(ByVal cutter As Integer)
 
         Dim cmbl As String()
-        Dim i1, i2, i3, i4, i5 As Integer
-        Dim cmbl2() As String
-        Dim j1, j2, j3, j4, j5 As Integer
+        Dim i As Integer
 
         ' A cutter of 0 rebuilds the quality list on Form1 as well; any other value refreshes only
         ' the five Form2 lists and leaves Form1.ComboBox1 and its selection untouched.
@@ -69,24 +67,24 @@ Module Module1
             ' Each pipe-separated string becomes one item per field, in the written order;
             ' "30|24|15|7" gives four items. An empty string would still add one blank item.
             cmbl = vBitrateCombo.Split("|")
-            For i1 = 0 To cmbl.Length - 1
-                Form2.ComboBox1.Items.Add(cmbl(i1))
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox1.Items.Add(cmbl(i))
             Next
             cmbl = vFramerateCombo.Split("|")
-            For i2 = 0 To cmbl.Length - 1
-                Form2.ComboBox2.Items.Add(cmbl(i2))
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox2.Items.Add(cmbl(i))
             Next
             cmbl = vFramesizeCombo.Split("|")
-            For i3 = 0 To cmbl.Length - 1
-                Form2.ComboBox3.Items.Add(cmbl(i3))
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox3.Items.Add(cmbl(i))
             Next
             cmbl = vAspectratioCombo.Split("|")
-            For i4 = 0 To cmbl.Length - 1
-                Form2.ComboBox4.Items.Add(cmbl(i4))
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox4.Items.Add(cmbl(i))
             Next
             cmbl = aBitrateCombo.Split("|")
-            For i5 = 0 To cmbl.Length - 1
-                Form2.ComboBox5.Items.Add(cmbl(i5))
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox5.Items.Add(cmbl(i))
             Next
 
         Else
@@ -100,25 +98,25 @@ Module Module1
             Form2.ComboBox4.Items.Clear()
             Form2.ComboBox5.Items.Clear()
 
-            cmbl2 = vBitrateCombo.Split("|")
-            For j1 = 0 To cmbl2.Length - 1
-                Form2.ComboBox1.Items.Add(cmbl2(j1))
+            cmbl = vBitrateCombo.Split("|")
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox1.Items.Add(cmbl(i))
             Next
-            cmbl2 = vFramerateCombo.Split("|")
-            For j2 = 0 To cmbl2.Length - 1
-                Form2.ComboBox2.Items.Add(cmbl2(j2))
+            cmbl = vFramerateCombo.Split("|")
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox2.Items.Add(cmbl(i))
             Next
-            cmbl2 = vFramesizeCombo.Split("|")
-            For j3 = 0 To cmbl2.Length - 1
-                Form2.ComboBox3.Items.Add(cmbl2(j3))
+            cmbl = vFramesizeCombo.Split("|")
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox3.Items.Add(cmbl(i))
             Next
-            cmbl2 = vAspectratioCombo.Split("|")
-            For j4 = 0 To cmbl2.Length - 1
-                Form2.ComboBox4.Items.Add(cmbl2(j4))
+            cmbl = vAspectratioCombo.Split("|")
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox4.Items.Add(cmbl(i))
             Next
-            cmbl2 = aBitrateCombo.Split("|")
-            For j5 = 0 To cmbl2.Length - 1
-                Form2.ComboBox5.Items.Add(cmbl2(j5))
+            cmbl = aBitrateCombo.Split("|")
+            For i = 0 To cmbl.Length - 1
+                Form2.ComboBox5.Items.Add(cmbl(i))
             Next
 
         End If
